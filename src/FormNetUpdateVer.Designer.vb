@@ -71,6 +71,7 @@ Partial Class FormNetUpdateVer
         '
         'Button1
         '
+        Me.Button1.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.Button1.Image = Global.GHUpdater.My.Resources.Resources.dialog_ok
         Me.Button1.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.Button1.Location = New System.Drawing.Point(15, 181)
