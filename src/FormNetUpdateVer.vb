@@ -2,9 +2,8 @@ Public Class FormNetUpdateVer
     Private Sub FormNetUpdateVer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' LoadFile replaces the box's text, so the update line must be appended after it.
         RichTextBox1.LoadFile(Application.StartupPath & "\appdata\hosts-ver.txt", RichTextBoxStreamType.PlainText)
-        ' Date and time parts are not zero-padded, so 9:05:03 on 5 March shows as 9:5:3 on 5.3.
-        RichTextBox1.Text = RichTextBox1.Text & vbCrLf & vbCrLf & "Youtube & Google Servisleri " & My.Computer.Clock.LocalTime.Day & "." & My.Computer.Clock.LocalTime.Month &
-            "." & My.Computer.Clock.LocalTime.Year & " tarihi ve " & My.Computer.Clock.LocalTime.Hour & ":" & My.Computer.Clock.LocalTime.Minute & ":" & My.Computer.Clock.LocalTime.Second & " saatinde güncellenmiştir."
+        RichTextBox1.Text = RichTextBox1.Text & vbCrLf & vbCrLf & "Youtube & Google Servisleri " & My.Computer.Clock.LocalTime.ToString("dd.MM.yyyy") &
+            " tarihi ve " & My.Computer.Clock.LocalTime.ToString("HH\:mm\:ss") & " saatinde güncellenmiştir."
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -18,7 +17,7 @@ Public Class FormNetUpdateVer
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        FormEditFile.ShowDialog()
         FormEditFile.RichTextBox1.LoadFile(Application.StartupPath & "\appdata\hosts", RichTextBoxStreamType.PlainText)
+        FormEditFile.ShowDialog()
     End Sub
 End Class
