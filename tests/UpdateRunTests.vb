@@ -1,6 +1,3 @@
-Imports System.Net
-Imports GHUpdater
-
 Public Class UpdateRunTests
     Private Shared Function AppData(ByVal name As String) As String
         Directory.CreateDirectory(Path.Combine(Application.StartupPath, "appdata"))
